@@ -1,0 +1,25 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class Registration
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    ''' <summary>
+    ''' Handles Click, not LinkClicked, so a click anywhere on the label opens the site through the
+    ''' shell.
+    ''' </summary>
+    Private Sub llBRAMENIX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles llBRAMENIX.Click
+        System.Diagnostics.Process.Start("www.vendorsites.example")
+
+    End Sub
+End Class
