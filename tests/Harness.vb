@@ -1,0 +1,75 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the real main form as the program does, beside a JalneRio.exe.config of the test's own,
+''' and answers its modal dialogs from a timer on the test's thread.
+''' </summary>
+Public Module Harness
+    Public ReadOnly ExeDir As String = Path.GetDirectoryName(GetType(JalneRio.frmMain).Assembly.Location)
+    Public ReadOnly ConfigPath As String = Path.Combine(ExeDir, "JalneRio.exe.config")
+
+    Public Sub WriteConfig(Optional eula As String = "YES", Optional evaluation As String = "TRUE",
+                           Optional orientation As String = "X-X Axis", Optional units As String = "INCH",
+                           Optional filter As String = "ALL", Optional material As String = "Steel",
+                           Optional moe As String = "29000000")
+        Dim config = <configuration><appSettings>
+                         <add key="EULA Agreement" value=<%= eula %>/>
+                         <add key="Evaluation" value=<%= evaluation %>/>
+                         <add key="Orientation" value=<%= orientation %>/>
+                         <add key="Units" value=<%= units %>/>
+                         <add key="Shape Filter" value=<%= filter %>/>
+                         <add key="Material" value=<%= material %>/>
+                         <add key="MOE" value=<%= moe %>/>
+                     </appSettings></configuration>
+        config.Save(ConfigPath)
+    End Sub
+
+    Public Function Setting(key As String) As String
+        Return XDocument.Load(ConfigPath).Descendants("add").Single(Function(a) a.@key = key).@value
+    End Function
+
+    Public Function Open() As JalneRio.frmMain
+        Dim f As New JalneRio.frmMain
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Runs act and gives each modal dialog that comes on top while it runs the next answer.
+    ''' </summary>
+    Public Sub Answering(act As Action, ParamArray answers() As Action(Of Form))
+        Dim queue As New Queue(Of Action(Of Form))(answers)
+        Dim last As Form = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(d) d.Modal AndAlso d.Visible)
+                               If top Is Nothing OrElse top Is last OrElse queue.Count = 0 Then Return
+                               last = top
+                               queue.Dequeue()(top)
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Dispose()
+        End Try
+        Assert.Empty(queue)
+    End Sub
+
+    ''' <summary>The caption and text of a message box, which Mono keeps in a private field.</summary>
+    Public Function Said(box As Form) As String
+        Return box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+    End Function
+
+    ''' <summary>An answer that reads a message box into said and closes it with OK.</summary>
+    Public Function Ok(said As List(Of String)) As Action(Of Form)
+        Return Sub(box)
+                   said.Add(Harness.Said(box))
+                   box.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+End Module
