@@ -207,11 +207,11 @@ Partial Public Class frmMain
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matAluminumWrought_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matAluminumWrought_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matAluminumWrought.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matBerylliumCopper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matBerylliumCopper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matBerylliumCopper.Click
         menuMaterialClick(sender, e)
     End Sub
 
@@ -219,7 +219,7 @@ Partial Public Class frmMain
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matBronze_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matBronze_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matBronze.Click
         menuMaterialClick(sender, e)
     End Sub
 
@@ -227,7 +227,7 @@ Partial Public Class frmMain
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matGlass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matGlass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matGlass.Click
         menuMaterialClick(sender, e)
     End Sub
 
@@ -235,7 +235,7 @@ Partial Public Class frmMain
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matMagnesium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matMagnesium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matMagnesium.Click
         menuMaterialClick(sender, e)
     End Sub
 
@@ -247,35 +247,35 @@ Partial Public Class frmMain
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matTitanium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matTitanium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matTitanium.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matTungsten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matTungsten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matTungsten.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matDouglasFir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matDouglasFir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matDouglasFir.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matHemlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matHemlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matHemlock.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matPineNorway_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matPineNorway_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matPineNorway.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matPineSouthern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matPineSouthern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matPineSouthern.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matRedwood_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matRedwood_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matRedwood.Click
         menuMaterialClick(sender, e)
     End Sub
 
-    Private Sub matUserDefined_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub matUserDefined_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles matUserDefined.Click
         Dim frmUserMaterial As New usermaterial
         If menuItemMetric.Checked = True Then
             frmUserMaterial.laUserMaterial.Text = "N/mm^2"
@@ -532,63 +532,63 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub menuItemShapeAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeAll.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeW.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeM.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeS.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeHP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeHP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeHP.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeC.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeMC.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeL.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeWT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeWT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeWT.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeMT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeMT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeMT.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeST.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShape2L_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShape2L_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShape2L.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapeHSS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapeHSS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapeHSS.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemShapePIPE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemShapePIPE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemShapePIPE.Click
         menuShapeFilterChanged(sender, e)
     End Sub
 
-    Private Sub menuItemHelpContents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub menuItemHelpContents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemHelpContents.Click
 
         Dim Assm As [Assembly] = [Assembly].GetExecutingAssembly()
         Dim AssmPath As String = Assm.Location

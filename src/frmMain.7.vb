@@ -485,7 +485,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub tbIActual_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbIActual_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbIActual.TextChanged
         tbYMax.Text = vbNullString
         tbYX.Text = vbNullString
         tbYU.Text = vbNullString
@@ -507,7 +507,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub tbZActual_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbZActual_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbZActual.TextChanged
         tbSMax.Text = vbNullString
         tbSX.Text = vbNullString
         tbSU.Text = vbNullString
@@ -717,13 +717,13 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub tbIMin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbIMin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbIMin.TextChanged
         'Imin set only by setImin
         dvFind.RowFilter = dvFindFilter()
         dvFind.Sort = "Depth DESC"
     End Sub
 
-    Private Sub tbZMin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tbZMin_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbZMin.TextChanged
         'Zmin set only by setZmin
         dvFind.RowFilter = dvFindFilter()
         dvFind.Sort = "Depth DESC"

@@ -144,14 +144,14 @@ Partial Public Class frmMain
                         Me.matNickel.Checked = False
                         Me.matSteel.Checked = False
                         Me.matUserDefined.Checked = False
-                        ' Names are compared as exact strings, so case and punctuation must match
-                        ' the file. For example, "Redwood" would not match "redwood".
+                        ' Names are compared as exact strings: the menu texts without "&", as
+                        ' saveConfig writes them.
                         matName = .Attributes.GetNamedItem("value").Value
-                        If matName = "Aluminum" Then
+                        If matName = "Aluminum, Cast" Then
                             Me.matAluminum.Checked = True
-                        ElseIf matName = "Aluminum, wrought" Then
+                        ElseIf matName = "Aluminum, Wrought" Then
                             Me.matAluminumWrought.Checked = True
-                        ElseIf matName = "Beryllium copper" Then
+                        ElseIf matName = "Beryllium Copper" Then
                             Me.matBerylliumCopper.Checked = True
                         ElseIf matName = "Brass" Then
                             Me.matBrass.Checked = True
@@ -181,7 +181,7 @@ Partial Public Class frmMain
                             Me.matPineNorway.Checked = True
                         ElseIf matName = "Pine, Southern" Then
                             Me.matPineSouthern.Checked = True
-                        ElseIf matName = "redwood" Then
+                        ElseIf matName = "Redwood" Then
                             Me.matRedwood.Checked = True
                         ElseIf matName = "User-defined" Then
                             Me.matUserDefined.Checked = True

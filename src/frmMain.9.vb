@@ -576,7 +576,7 @@ Partial Public Class frmMain
 	
 #End Region
 
-    Private Sub menuItemRegistration_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub menuItemRegistration_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles menuItemRegistration.Click
 
         'Verifies if the user has registered
         'If changes have already been completed, let user know

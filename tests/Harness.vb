@@ -39,25 +39,49 @@ Public Module Harness
     End Function
 
     ''' <summary>
-    ''' Runs act and gives each modal dialog that comes on top while it runs the next answer.
+    ''' Runs act and gives each modal dialog that comes on top while it runs the next answer. An
+    ''' answer runs outside the timer's tick, so that a dialog it opens gets answered too.
     ''' </summary>
     Public Sub Answering(act As Action, ParamArray answers() As Action(Of Form))
         Dim queue As New Queue(Of Action(Of Form))(answers)
         Dim last As Form = Nothing
+        Dim answered As New HashSet(Of Form)
+        Dim deadline = Date.Now.AddSeconds(30)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(d) d.Modal AndAlso d.Visible)
+                               If top IsNot Nothing AndAlso Date.Now > deadline Then top.DialogResult = DialogResult.Cancel
                                If top Is Nothing OrElse top Is last OrElse queue.Count = 0 Then Return
                                last = top
-                               queue.Dequeue()(top)
+                               answered.Add(top)
+                               Dim answer = queue.Dequeue()
+                               top.BeginInvoke(Sub() answer(top))
                            End Sub
         t.Start()
         Try
             act()
         Finally
             t.Dispose()
+            ' The program leaves its dialogs to the finalizer, where Mono's Form.Dispose fails.
+            For Each d In answered
+                d.Dispose()
+            Next
         End Try
         Assert.Empty(queue)
+    End Sub
+
+    Public Sub AssertNear(expected As Double, actual As String)
+        Assert.True(Math.Abs(CDbl(actual) - expected) <= Math.Abs(expected) * 0.001, $"expected {expected}, shown {actual}")
+    End Sub
+
+    ''' <summary>Case, P and L typed in, then I and Z on the Exact I, Z page.</summary>
+    Public Sub EnterExact(f As JalneRio.frmMain, config As Integer, p As String, l As String, i As String, z As String)
+        f.lbConfigs.SelectedIndex = config
+        f.tbP.Text = p
+        f.tbL.Text = l
+        f.tcDetermineShape.SelectedIndex = 3
+        f.tbExactI.Text = i
+        f.tbExactZ.Text = z
     End Sub
 
     ''' <summary>The caption and text of a message box, which Mono keeps in a private field.</summary>
