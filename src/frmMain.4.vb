@@ -626,10 +626,6 @@ Partial Public Class frmMain
         ' Runs before any data or configuration is loaded.
         checkAccepted()
 
-        ' Under Mono a DataGrid follows dvChoose only once it has a handle, and the one on the
-        ' hidden Choose-A-Shape page has none yet, so UnSelect would index rows it never built.
-        Dim hGrid2 As IntPtr = DataGrid2.Handle
-
         PI = 3.141592653589793
         I = 0
         Z = 0

@@ -630,8 +630,6 @@ Partial Public Class  frmMain
 				dvChoose.Table = dtChooseMetricYY
 			End If
 		End If
-		' Mono's DataGrid adds no rows for rows loaded into the table it shows, so its list is reset.
-		CType(BindingContext(dvChoose), CurrencyManager).Refresh()
 	End Sub
 
 End Class

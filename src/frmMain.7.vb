@@ -109,6 +109,14 @@ Partial Public Class frmMain
         End With
     End Sub
 
+    Private Sub dvFind_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles dvFind.ListChanged, dvChoose.ListChanged
+        ' Mono's DataGrid moves its current cell before it builds the rows of a changed list, and a
+        ' move that fails leaves it refusing every later selection, so the grid is bound anew first.
+        Dim grid As DataGrid = IIf(sender Is dvFind, DataGrid1, DataGrid2)
+        grid.DataSource = Nothing
+        grid.DataSource = sender
+    End Sub
+
     Private Sub tempData()
         ' The sample values keep B = L - A (48 - 36 = 12), as configs 2, 5, 13 and 18 require.
         tbP.Text = "5000"
@@ -181,8 +189,9 @@ Partial Public Class frmMain
                     ' it.
                     If a > 0 Then 'for 2,5, 13, 18, must set A first so it can check L vs A, and prevent L <= A
                         If CDbl(tbL.Text) > CDbl(tbA.Text) Then
+                            ' b is set after the box, whose handler reads back the rounded text.
+                            tbB.Text = CNF(l - a)
                             b = l - a
-                            tbB.Text = CNF(b)
                         Else 'clear out some unacceptable tests
                             ' L no larger than A gives no valid split. Clearing A and B fires
                             ' their own TextChanged handlers, which zero a and b.
@@ -222,8 +231,8 @@ Partial Public Class frmMain
             Select Case lbConfigs.SelectedIndex
                 Case 2, 5, 13, 18 'if these, set B=l-a
                     If l > a Then
+                        tbB.Text = CNF(l - a)
                         b = l - a
-                        tbB.Text = CNF(b)
                     Else 'clear out some unacceptable tests
                         b = 0
                         tbB.Text = vbNullString

@@ -71,7 +71,8 @@ Public Module Harness
     End Sub
 
     Public Sub AssertNear(expected As Double, actual As String)
-        Assert.True(Math.Abs(CDbl(actual) - expected) <= Math.Abs(expected) * 0.001, $"expected {expected}, shown {actual}")
+        ' The form shows four decimals, or three figures in scientific form.
+        Assert.True(Math.Abs(CDbl(actual) - expected) <= Math.Max(Math.Abs(expected) * 0.005, 0.00005), $"expected {expected}, shown {actual}")
     End Sub
 
     ''' <summary>Case, P and L typed in, then I and Z on the Exact I, Z page.</summary>
