@@ -421,7 +421,8 @@ Partial Public Class frmMain
                 Case 4
                     cSMax = P * c ^ 2 / 2 / (l + 2 * c) / Z
                     dSMax = P / 2 / (l + 2 * c) * (c ^ 2 - l ^ 2 / 4) / Z
-                    If cSMax > dSMax Then
+                    ' As in setZmin, dSMax is negative whenever c < l/2, so it wins on magnitude.
+                    If cSMax > Abs(dSMax) Then
                         sm = cSMax
                     Else
                         sm = dSMax

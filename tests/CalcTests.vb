@@ -25,6 +25,45 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub EachCaseShowsResultsOnlyWithItsOwnInputsValid()
+        ' Case, the box that completes its inputs, a value that breaks its rule, one that keeps it.
+        Dim rules = {(3, "a", "60", "40", -1000.0 * 40 / 5), (4, "c", "0", "20", 1000.0 / 2 / 140 * (400 - 2500) / 5),
+                     (10, "b", "0", "20", 1000.0 * 100 / 5), (6, "c", "0", "20", 1000.0 * 20 / 5)}
+        WriteConfig()
+        Using f = Open()
+            For Each rule In rules
+                EnterExact(f, rule.Item1, "1000", "100", "10", "5")
+                If rule.Item1 = 6 Then f.tbD.Text = "10"
+                Dim box = {f.tbA, f.tbB, f.tbC}.Single(Function(t) t.Name = "tb" & rule.Item2.ToUpper())
+                box.Text = rule.Item3
+                Assert.Equal("", f.tbSMax.Text)
+                box.Text = rule.Item4
+                AssertNear(rule.Item5, f.tbSMax.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PointsOutsideTheirCaseRangeStayBlank()
+        ' Case, a length it needs, the point box and its result box, a point inside, one outside.
+        Dim ranges = {(1, "", "X", "50", "60"), (3, "a", "V", "50", "80"), (10, "b", "V", "110", "130")}
+        WriteConfig()
+        Using f = Open()
+            For Each range In ranges
+                EnterExact(f, range.Item1, "1000", "100", "10", "5")
+                If range.Item2 = "a" Then f.tbA.Text = "30"
+                If range.Item2 = "b" Then f.tbB.Text = "20"
+                Dim point = If(range.Item3 = "X", f.tbX, f.tbV)
+                Dim deflection = If(range.Item3 = "X", f.tbYX, f.tbYV)
+                point.Text = range.Item4
+                Assert.NotEqual("", deflection.Text)
+                point.Text = range.Item5
+                Assert.Equal("", deflection.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FindAShapeListsShapesAboveBothMinimumsDeepestFirst()
         WriteConfig()
         Using f = Open()
@@ -45,6 +84,10 @@ Public Class CalcTests
             f.DataGrid1.CurrentCell = New DataGridCell(2, 0)
             Assert.Equal(rows(2)("I").ToString(), f.tbIActual.Text)
             AssertNear(-1000.0 * 100 / 8 / CDbl(rows(2)("Z")), f.tbSMax.Text)
+            f.cbAllowDeflection.Checked = False
+            Assert.Equal(f.dvChoose.Cast(Of DataRowView)().Count(Function(r) r("Z") >= 0.625), f.dvFind.Count)
+            f.cbAllowStress.Checked = False
+            Assert.Equal(0, f.dvFind.Count)
         End Using
     End Sub
 
