@@ -67,12 +67,8 @@ Public Class CalcTests
     Public Sub FindAShapeListsShapesAboveBothMinimumsDeepestFirst()
         WriteConfig()
         Using f = Open()
-            f.lbConfigs.SelectedIndex = 0
-            f.tbP.Text = "1000"
-            f.tbL.Text = "100"
-            f.cbAllowStress.Checked = True
+            EnterLoad(f, 0, "1000", "100", "20000")
             f.cbAllowDeflection.Checked = True
-            f.tbAllowStress.Text = "20000"
             Assert.Equal(0, f.dvFind.Count)
             f.tbAllowDeflection.Text = "0.1"
             AssertNear(1000.0 * 100 / 8 / 20000, f.tbZMin.Text)
@@ -95,9 +91,7 @@ Public Class CalcTests
     Public Sub ChooseAShapeRowFillsIAndZ()
         WriteConfig()
         Using f = Open()
-            f.lbConfigs.SelectedIndex = 0
-            f.tbP.Text = "1000"
-            f.tbL.Text = "100"
+            EnterLoad(f, 0, "1000", "100")
             f.tcDetermineShape.SelectedIndex = 1
             Dim row = f.dvChoose.Cast(Of DataRowView)().ToList().FindIndex(Function(r) r("Description") = "W5X16")
             f.DataGrid2.CurrentCell = New DataGridCell(row, 0)

@@ -75,11 +75,19 @@ Public Module Harness
         Assert.True(Math.Abs(CDbl(actual) - expected) <= Math.Max(Math.Abs(expected) * 0.005, 0.00005), $"expected {expected}, shown {actual}")
     End Sub
 
-    ''' <summary>Case, P and L typed in, then I and Z on the Exact I, Z page.</summary>
-    Public Sub EnterExact(f As JalneRio.frmMain, config As Integer, p As String, l As String, i As String, z As String)
+    ''' <summary>Case, P and L picked and typed in, and optionally an allowable stress.</summary>
+    Public Sub EnterLoad(f As JalneRio.frmMain, config As Integer, p As String, l As String, Optional allowStress As String = Nothing)
         f.lbConfigs.SelectedIndex = config
         f.tbP.Text = p
         f.tbL.Text = l
+        If allowStress Is Nothing Then Return
+        f.cbAllowStress.Checked = True
+        f.tbAllowStress.Text = allowStress
+    End Sub
+
+    ''' <summary>Case, P and L typed in, then I and Z on the Exact I, Z page.</summary>
+    Public Sub EnterExact(f As JalneRio.frmMain, config As Integer, p As String, l As String, i As String, z As String)
+        EnterLoad(f, config, p, l)
         f.tcDetermineShape.SelectedIndex = 3
         f.tbExactI.Text = i
         f.tbExactZ.Text = z

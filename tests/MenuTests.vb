@@ -62,11 +62,7 @@ Public Class MenuTests
     Public Sub ShapeFilterNarrowsBothGrids()
         WriteConfig()
         Using f = Open()
-            f.lbConfigs.SelectedIndex = 0
-            f.tbP.Text = "1000"
-            f.tbL.Text = "100"
-            f.cbAllowStress.Checked = True
-            f.tbAllowStress.Text = "20000"
+            EnterLoad(f, 0, "1000", "100", "20000")
             Assert.NotEqual(0, f.dvFind.Count)
             f.menuItemShapeW.PerformClick()
             Assert.Equal("W", f.laShapeFilter.Text)
@@ -84,11 +80,7 @@ Public Class MenuTests
     Public Sub FindAShapeFollowsP()
         WriteConfig()
         Using f = Open()
-            f.lbConfigs.SelectedIndex = 0
-            f.tbP.Text = "1000"
-            f.tbL.Text = "100"
-            f.cbAllowStress.Checked = True
-            f.tbAllowStress.Text = "20000"
+            EnterLoad(f, 0, "1000", "100", "20000")
             Dim rows = f.dvFind.Count
             f.tbP.Text = "100000"
             AssertNear(100000.0 * 100 / 8 / 20000, f.tbZMin.Text)
