@@ -109,10 +109,10 @@ Partial Public Class frmMain
         End With
     End Sub
 
-    Private Sub dvFind_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles dvFind.ListChanged, dvChoose.ListChanged
+    Private Sub dvShapes_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles dvFind.ListChanged, dvChoose.ListChanged
         ' Mono's DataGrid moves its current cell before it builds the rows of a changed list, and a
         ' move that fails leaves it refusing every later selection, so the grid is bound anew first.
-        Dim grid As DataGrid = IIf(sender Is dvFind, DataGrid1, DataGrid2)
+        Dim grid As DataGrid = If(sender Is dvFind, DataGrid1, DataGrid2)
         grid.DataSource = Nothing
         grid.DataSource = sender
     End Sub
