@@ -25,6 +25,8 @@ Partial Public Class frmMain
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        AddHandler CType(BindingContext(dvFind), CurrencyManager).ListChanged, AddressOf shapesManager_ListChanged
+        AddHandler CType(BindingContext(dvChoose), CurrencyManager).ListChanged, AddressOf shapesManager_ListChanged
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -18,7 +18,7 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub menuUnitsClick(ByVal sender As Object, ByVal e As System.EventArgs)
-
+        leaveShapeGrids()
 
         If sender Is menuItemInch Then
             menuItemMetric.Checked = False
@@ -105,6 +105,7 @@ Partial Public Class frmMain
     ''' so far are kept.
     ''' </summary>
     Public Sub menuAxisClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        leaveShapeGrids()
 
         If sender Is menuItemXX Then
             ' switch to X-X axis menus

@@ -110,11 +110,25 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub dvShapes_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles dvFind.ListChanged, dvChoose.ListChanged
-        ' Mono's DataGrid moves its current cell before it builds the rows of a changed list, and a
-        ' move that fails leaves it refusing every later selection, so the grid is bound anew first.
-        Dim grid As DataGrid = If(sender Is dvFind, DataGrid1, DataGrid2)
-        grid.DataSource = Nothing
-        grid.DataSource = sender
+        ' Mono's CurrencyManager moves a grid's current cell before the grid builds the rows of a
+        ' changed list: the move fails on rows the grid doesn't have, and one that succeeds edits
+        ' the cell, which takes the keyboard focus. So the grid lets go of the list until the
+        ' manager is done with it (shapesManager_ListChanged).
+        If sender Is dvFind Then DataGrid1.DataSource = Nothing Else DataGrid2.DataSource = Nothing
+    End Sub
+
+    Private Sub shapesManager_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        Dim manager As CurrencyManager = CType(sender, CurrencyManager)
+        Dim grid As DataGrid = If(manager.List Is dvFind, DataGrid1, DataGrid2)
+        grid.DataSource = manager.List
+        ' Mono's grid fails on a key when it has no rows, so an empty one takes no focus.
+        grid.Enabled = manager.Count > 0
+    End Sub
+
+    Private Sub leaveShapeGrids()
+        ' Mono's grid repaints the cell it edits as it lets go of the focus, which fails once its
+        ' list holds another table, so a grid lets go before its table changes.
+        If DataGrid1.ContainsFocus OrElse DataGrid2.ContainsFocus Then tcDetermineShape.Focus()
     End Sub
 
     Private Sub tempData()

@@ -1123,7 +1123,7 @@ Partial Public Class frmMain
         Me.DataGridTableStyle2.DataGrid = Me.DataGrid2
         Me.DataGridTableStyle2.GridColumnStyles.AddRange(New System.Windows.Forms.DataGridColumnStyle() {Me.DataGridTextBoxColumn6, Me.DataGridTextBoxColumn7, Me.DataGridTextBoxColumn8, Me.DataGridTextBoxColumn9})
         Me.DataGridTableStyle2.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.DataGridTableStyle2.MappingName = ""
+        Me.DataGridTableStyle2.MappingName = "DataGrid2"
         Me.DataGridTableStyle2.PreferredColumnWidth = 10
         '
         'DataGridTextBoxColumn6

@@ -93,6 +93,26 @@ Public Module Harness
         f.tbExactZ.Text = z
     End Sub
 
+    ''' <summary>
+    ''' A key pressed on the control with the focus, posted to the program's message loop as Mono's
+    ''' X11 driver posts a key from the keyboard.
+    ''' </summary>
+    Public Sub Press(f As Form, key As Keys)
+        Dim winForms = GetType(Control).Assembly
+        Dim msgType = winForms.GetType("System.Windows.Forms.Msg")
+        Dim post = winForms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Static,
+                                                                            Nothing, {GetType(IntPtr), msgType, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        post.Invoke(Nothing, {f.ActiveControl.Handle, [Enum].ToObject(msgType, &H100), New IntPtr(key), IntPtr.Zero})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A shortcut key as the form receives it.</summary>
+    Public Sub PressShortcut(f As Form, keys As Keys)
+        Dim msg = Message.Create(f.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero)
+        GetType(Form).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {msg, keys})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The caption and text of a message box, which Mono keeps in a private field.</summary>
     Public Function Said(box As Form) As String
         Return box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
