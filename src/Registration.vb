@@ -15,11 +15,11 @@ Partial Public Class Registration
     End Sub
 
     ''' <summary>
-    ''' Handles Click, not LinkClicked, so a click anywhere on the label opens the site through the
-    ''' shell.
+    ''' Handles Click, not LinkClicked, so a click anywhere on the label opens the site with the
+    ''' desktop's opener, xdg-open (Mono's shell execute never runs it for an address).
     ''' </summary>
     Private Sub llBRAMENIX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles llBRAMENIX.Click
-        System.Diagnostics.Process.Start("www.vendorsites.example")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.vendorsites.example")
 
     End Sub
 End Class

@@ -290,6 +290,7 @@ Partial Public Class frmMain
         frmUserMaterial.ShowDialog()
         ' CDbl raises an error if the dialog text is not numeric.
         MOE = CDbl(frmUserMaterial.materialText) ' brings back values
+        frmUserMaterial.Dispose()
 
         ' laYoung must be set before menuMaterialClick, because setMOE's user-defined branch reads
         ' the value back from this label.

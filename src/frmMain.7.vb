@@ -737,6 +737,7 @@ Partial Public Class frmMain
     Private Sub menuItemAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuItemAbout.Click
         Dim dlg As New helpAboutJalneRio()
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
 
@@ -812,6 +813,7 @@ Partial Public Class frmMain
                     If EULAState = "YES" Then Exit For
                     Dim dlg As New EULA()
                     dlg.ShowDialog()
+                    dlg.Dispose()
                     If dlg.DialogResult = DialogResult.Yes Then
                         ' The acceptance is written back to the config file, so it persists across
                         ' runs.
@@ -824,6 +826,9 @@ Partial Public Class frmMain
                         ' The End statement below stops the process at once. Closing events, and
                         ' so saveConfig, do not run.
                         MsgBox(strMessage, 0, strLicense)
+                        ' Mono makes this window the owner of the message box, which it never
+                        ' disposes; the window lets go of it here, before the finalizer can fail.
+                        Me.Dispose()
                         End
                     End If
                     ' Only the first "EULA Agreement" entry is acted on.

@@ -652,6 +652,7 @@ goto1:
                 APITestResult = APITestResult & "We hope you that find the registered version to be valuable tool."
                 APITestHeading = "THANK YOU"
                 MsgBox(APITestResult, , APITestHeading)
+                fmReg.Dispose()
                 Exit Sub
             End If
             ' After a wrong password the same dialog is shown again, until the correct password is
@@ -659,6 +660,7 @@ goto1:
             GoTo goto1
 
         End If
+        fmReg.Dispose()
 
     End Sub
 

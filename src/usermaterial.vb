@@ -25,9 +25,9 @@ Partial Public Class usermaterial
             ' positive.
             If tbUserMaterial.Text > 0 Then
                 materialText = tbUserMaterial.Text
-                ' Hiding rather than closing keeps the text box readable through materialText
-                ' after the dialog returns.
-                Me.Hide()
+                ' Ending the modal dialog leaves it undisposed, so the text box stays readable
+                ' through materialText after the dialog returns.
+                Me.DialogResult = DialogResult.OK
             Else
                 MsgBox("The Modulus must be a positive number.")
             End If
@@ -39,7 +39,7 @@ Partial Public Class usermaterial
     End Sub
 
     Private Sub btnUserMaterialCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUserMaterialCancel.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
 
     End Sub
 End Class

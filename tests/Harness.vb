@@ -45,7 +45,6 @@ Public Module Harness
     Public Sub Answering(act As Action, ParamArray answers() As Action(Of Form))
         Dim queue As New Queue(Of Action(Of Form))(answers)
         Dim last As Form = Nothing
-        Dim answered As New HashSet(Of Form)
         Dim deadline = Date.Now.AddSeconds(30)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
@@ -53,7 +52,6 @@ Public Module Harness
                                If top IsNot Nothing AndAlso Date.Now > deadline Then top.DialogResult = DialogResult.Cancel
                                If top Is Nothing OrElse top Is last OrElse queue.Count = 0 Then Return
                                last = top
-                               answered.Add(top)
                                Dim answer = queue.Dequeue()
                                top.BeginInvoke(Sub() answer(top))
                            End Sub
@@ -62,10 +60,6 @@ Public Module Harness
             act()
         Finally
             t.Dispose()
-            ' The program leaves its dialogs to the finalizer, where Mono's Form.Dispose fails.
-            For Each d In answered
-                d.Dispose()
-            Next
         End Try
         Assert.Empty(queue)
     End Sub
