@@ -376,7 +376,7 @@ Partial Public Class frmMain
 
         If menuItemMetric.Checked = True Then
             MOE = Pa ' modulus of elasticity value implemented (Pa or PSI)
-            laUOMYoung.Text = "N/m^2" ' unit designator displayed in GUI
+            laUOMYoung.Text = "N/mm^2" ' unit designator displayed in GUI
 
             laUOM.Text = "METRIC" ' shape selection constraint (metric or inch)
         Else
@@ -483,7 +483,7 @@ Partial Public Class frmMain
         ' Must run after the unit check marks are set; every caller changes them first.
         If menuItemMetric.Checked = True Then
             MOE = Pa ' modulus of elasticity value implemented (Pa or PSI)
-            laUOMYoung.Text = "N/m^2" ' unit designator displayed in GUI
+            laUOMYoung.Text = "N/mm^2" ' unit designator displayed in GUI
 
             laUOM.Text = "METRIC" ' shape selection constraint (metric or inch)
         Else

@@ -340,7 +340,7 @@ Partial Public Class  frmMain
 					dim3 = CDbl(tbDim3.Text)
 					a1 = dim1 - dim3
 					a2 = dim2 - dim3
-					If dim2 > a2 And dim1 > a1 Then
+					If dim2 > dim3 And dim1 > dim3 Then
 						yBar = dim2 - ((dim1 - a1) * (2 * a2 + dim1) + a2 ^ 2) / 2 / (a2 + dim1)
 						I = 1 / 3 * ((dim1 - a1) * yBar ^ 3 + dim1 * (dim2 - yBar) ^ 3 - (dim1 - (dim1 - a1)) * (dim2 - yBar - (dim1 - a1)) ^ 3)
 						Z = I / yBar
@@ -353,7 +353,7 @@ Partial Public Class  frmMain
 					dim3 = CDbl(tbDim3.Text)
 					a1 = dim1 - dim3
 					a2 = dim2 - dim3
-					If dim2 > a2 And dim1 > a1 Then
+					If dim2 > dim3 And dim1 > dim3 Then
 						yBar = dim1 - ((dim1 - a1) * (2 * a1 + dim2) + a1 ^ 2) / 2 / (a1 + dim2)
 						I = 1 / 3 * ((dim1 - a1) * yBar ^ 3 + dim2 * (dim1 - yBar) ^ 3 - (dim2 - (dim1 - a1)) * (dim1 - yBar - (dim1 - a1)) ^ 3)
 						Z = I / yBar

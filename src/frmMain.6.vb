@@ -229,7 +229,7 @@ Partial Public Class frmMain
                 Case 6
                     cI = 1 / 3.0 * P * c ^ 2 / MOE / ya * (c + l)
                     dI = 1 / 15.55 * P * c * l ^ 2 / MOE / ya
-                    eI = 1 / 6.0 * c * l * d / MOE / ya
+                    eI = 1 / 6.0 * P * c * l * d / MOE / ya
                     If cI > dI Then
                         Imin = cI
                     Else
@@ -343,7 +343,7 @@ Partial Public Class frmMain
                 Case 6
                     cYMax = P * c ^ 2 / 3 / MOE / I * (c + l)
                     dYMax = -1 / 15.55 * P * c * l ^ 2 / MOE / I
-                    eYMax = 1 / 6.0 * c * l * d / MOE / I
+                    eYMax = 1 / 6.0 * P * c * l * d / MOE / I
                     ' The Abs on dYMax lets a negative candidate win on magnitude. ym then keeps
                     ' its negative sign.
                     If cYMax > Abs(dYMax) Then

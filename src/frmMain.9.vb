@@ -155,7 +155,7 @@ Partial Public Class frmMain
         AISC(8, n + 5) = "76.8" 'Zx
         AISC(9, n + 5) = "19.5" 'rlx
 
-        AISC(10, n + 5) = "S10X158" 'shape
+        AISC(10, n + 5) = "S610X158" 'shape
         AISC(11, n + 5) = "1.55" 'mass (kg per meter of length)
         AISC(12, n + 5) = "622" 'Depth
         AISC(13, n + 5) = "200" 'flange width
@@ -382,7 +382,7 @@ Partial Public Class frmMain
         AISC(4, n + 16) = "0" 'flange width
         AISC(5, n + 16) = "12"
         AISC(6, n + 16) = "1880" 'Ix
-        AISC(7, n + 16) = "588" 'Sx
+        AISC(7, n + 16) = "188" 'Sx
         AISC(8, n + 16) = "851" 'Zx
         AISC(9, n + 16) = "142" 'rlx
 

@@ -197,6 +197,60 @@ Public Class CalcTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub OverhangingEndsDeflectMostAtTheUnloadedTip()
+        WriteConfig()
+        Using f = Open()
+            EnterExact(f, 6, "1000", "100", "10", "10")
+            f.tbC.Text = "20"
+            f.tbD.Text = "80"
+            Dim tip = 1000.0 * 20 * 100 * 80 / 6 / MOE / 10
+            AssertNear(tip, f.tbYMax.Text)
+            f.tcDetermineShape.SelectedIndex = 0
+            f.cbAllowDeflection.Checked = True
+            f.tbAllowDeflection.Text = "0.05"
+            AssertNear(tip * 10 / 0.05, f.tbIMin.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SampleShapesHoldTheirSectionValues()
+        WriteConfig()
+        Using f = Open()
+            Dim shape = Function(name As String) f.dvChoose.Cast(Of DataRowView)().Single(Function(r) r("Description") = name)
+            Assert.Equal(1880.0 / 10, shape("HSS20X12X5/8")("Z"))
+            f.menuItemMetric.PerformClick()
+            Assert.Equal(622.0, shape("S610X158")("Depth"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnglesThickerThanALegGiveNoSection()
+        WriteConfig()
+        Using f = Open()
+            f.tcDetermineShape.SelectedIndex = 2
+            For Each angle In {4, 5}
+                f.lbCustomShapes.SelectedIndex = angle
+                f.tbDim1.Text = "1"
+                f.tbDim2.Text = "6"
+                f.tbDim3.Text = "2"
+                Assert.Equal({"", ""}, {f.tbIActual.Text, f.tbZActual.Text})
+                f.tbDim1.Text = "4"
+                Assert.NotEqual("", f.tbIActual.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MetricModulusIsInNewtonsPerSquareMillimetre()
+        WriteConfig(units:="METRIC", moe:="200000")
+        Using f = Open()
+            Assert.Equal("N/mm^2", f.laUOMYoung.Text)
+            f.matCopper.PerformClick()
+            Assert.Equal("N/mm^2", f.laUOMYoung.Text)
+        End Using
+    End Sub
+
     Private Shared Function Record(type As String, name As String, ix As String, metric As String) As String
         Dim fields(88) As String
         For n = 0 To 88
