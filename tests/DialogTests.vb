@@ -26,12 +26,8 @@ Public Class DialogTests
 
     <Fact>
     Public Sub SiteLinksGoToTheDesktopOpener()
-        ' A stand-in for xdg-open, first on PATH, that records what it is given.
-        Dim bin = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        Dim opened = Path.Combine(bin, "opened")
-        File.WriteAllText(Path.Combine(bin, "xdg-open"), $"#!/bin/sh{vbLf}echo ""$1"" >> ""{opened}""{vbLf}")
-        Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim opener = StandIn("xdg-open")
+        Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(opener) & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim click = Function(name As String, link As Control, args As EventArgs) _
                         GetType(LinkLabel).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {args})
         WriteConfig()
@@ -50,11 +46,7 @@ Public Class DialogTests
                       End Sub)
             Assert.True(f.Visible)
         End Using
-        Dim deadline = Date.Now.AddSeconds(10)
-        While (Not File.Exists(opened) OrElse File.ReadAllLines(opened).Length < 2) AndAlso Date.Now < deadline
-            Threading.Thread.Sleep(100)
-        End While
-        Assert.Equal({"http://www.northwindtimber.example", "http://www.vendorsites.example"}, File.ReadAllLines(opened))
+        Assert.Equal({"http://www.northwindtimber.example", "http://www.vendorsites.example"}, Arguments(opener, 2))
     End Sub
 
     <Fact>

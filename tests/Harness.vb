@@ -107,6 +107,26 @@ Public Module Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' A stand-in for an outside program, in a folder of its own, that writes each first argument
+    ''' it gets to a line of a file. Returns the program's path.
+    ''' </summary>
+    Public Function StandIn(name As String) As String
+        Dim program = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName, name)
+        File.WriteAllText(program, $"#!/bin/sh{vbLf}echo ""$1"" >> ""{program}.args""{vbLf}")
+        Process.Start("chmod", "+x " & program).WaitForExit()
+        Return program
+    End Function
+
+    ''' <summary>The arguments a stand-in got, once it has got count of them or ten seconds passed.</summary>
+    Public Function Arguments(program As String, count As Integer) As String()
+        Dim deadline = Date.Now.AddSeconds(10)
+        While (Not File.Exists(program & ".args") OrElse File.ReadAllLines(program & ".args").Length < count) AndAlso Date.Now < deadline
+            Threading.Thread.Sleep(100)
+        End While
+        Return If(File.Exists(program & ".args"), File.ReadAllLines(program & ".args"), {})
+    End Function
+
     ''' <summary>The caption and text of a message box, which Mono keeps in a private field.</summary>
     Public Function Said(box As Form) As String
         Return box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports JalneRio
 
 Public Class MenuTests
@@ -124,11 +125,14 @@ Public Class MenuTests
 
     <Fact>
     Public Sub HelpContentsAndAbout()
+        Dim viewer = StandIn("viewer")
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", viewer)
         WriteConfig()
         Using f = Open()
-            Dim said As New List(Of String)
-            Answering(Sub() f.menuItemHelpContents.PerformClick(), Ok(said))
-            Assert.Single(said)
+            Answering(Sub() f.menuItemHelpContents.PerformClick())
+            Dim helpFile = Assert.Single(Arguments(viewer, 1))
+            Assert.Equal(Path.Combine(ExeDir, "JalneRio.chm"), helpFile)
+            Assert.Equal("ITSF", Text.Encoding.ASCII.GetString(File.ReadAllBytes(helpFile), 0, 4))
             Dim about As Form = Nothing
             Answering(Sub() f.menuItemAbout.PerformClick(),
                       Sub(d)
