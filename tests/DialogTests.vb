@@ -65,8 +65,8 @@ Public Class DialogTests
             Dim output = program.StandardOutput.ReadToEndAsync()
             Dim errors = program.StandardError.ReadToEndAsync()
             ' Mono names each control's window after its text.
-            xdotool("search --sync --name ""^DO NOT ACCEPT$"" mousemove --window %1 10 10 click 1")
-            xdotool("search --sync --name ""^OK$"" mousemove --window %1 10 10 click 1")
+            xdotool("search --sync --onlyvisible --name ""^DO NOT ACCEPT$"" mousemove --window %1 10 10 click 1")
+            xdotool("search --sync --onlyvisible --name ""^OK$"" mousemove --window %1 10 10 click 1")
             Assert.True(program.WaitForExit(20000))
             Assert.Equal("", (output.Result & errors.Result).Replace("Could not set X locale modifiers", "").Trim())
             Assert.Equal(0, program.ExitCode)
