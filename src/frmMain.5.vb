@@ -57,6 +57,7 @@ Partial Public Class  frmMain
 		tbYX.Text = Nothing
 		tbYU.Text = Nothing
 		tbYV.Text = Nothing
+		tbYW.Text = Nothing
 		tbSU.Visible = False
 		tbSV.Visible = False
 		tbSW.Visible = False

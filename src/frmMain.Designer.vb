@@ -2234,10 +2234,12 @@ Partial Public Class frmMain
         'dcIInchX
         '
         Me.dcIInchX.ColumnName = "I"
+        Me.dcIInchX.DataType = GetType(Double)
         '
         'dcZInchX
         '
         Me.dcZInchX.ColumnName = "Z"
+        Me.dcZInchX.DataType = GetType(Double)
         '
         'dtChooseInchYY
         '

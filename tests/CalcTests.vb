@@ -98,6 +98,10 @@ Public Class CalcTests
             Assert.Equal({"21.4", "8.55"}, {f.tbIActual.Text, f.tbZActual.Text})
             AssertNear(-1000.0 * 100 / 8 / 8.55, f.tbSMax.Text)
             AssertNear(5 / 384.0 * 1000 * 100 ^ 3 / MOE / 21.4, f.tbYMax.Text)
+            ' A click on the I column's header sorts by I, as a number.
+            f.dvChoose.Sort = "I"
+            Dim sorted = f.dvChoose.Cast(Of DataRowView)().Select(Function(r) CDbl(r("I"))).ToList()
+            Assert.Equal(sorted.OrderBy(Function(v) v), sorted)
         End Using
     End Sub
 
