@@ -9,7 +9,7 @@ Partial Public Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmMain))
-        Me.File = New System.Windows.Forms.MainMenu
+        Me.menuMain = New System.Windows.Forms.MainMenu
         Me.menuItemFile = New System.Windows.Forms.MenuItem
         Me.menuItemExit = New System.Windows.Forms.MenuItem
         Me.menuItemOptions = New System.Windows.Forms.MenuItem
@@ -221,7 +221,7 @@ Partial Public Class frmMain
         Me.dcIInchX = New System.Data.DataColumn
         Me.dcZInchX = New System.Data.DataColumn
         Me.dtChooseInchYY = New System.Data.DataTable
-        Me.dtTypeInchY = New System.Data.DataColumn
+        Me.dcTypeInchY = New System.Data.DataColumn
         Me.dcDescInchY = New System.Data.DataColumn
         Me.dcWLInchY = New System.Data.DataColumn
         Me.dcDepthInchY = New System.Data.DataColumn
@@ -281,9 +281,9 @@ Partial Public Class frmMain
         CType(Me.dtFindInchYY, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'File
+        'menuMain
         '
-        Me.File.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.menuItemFile, Me.menuItemOptions, Me.menuItemHelp})
+        Me.menuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.menuItemFile, Me.menuItemOptions, Me.menuItemHelp})
         '
         'menuItemFile
         '
@@ -2243,12 +2243,12 @@ Partial Public Class frmMain
         '
         'dtChooseInchYY
         '
-        Me.dtChooseInchYY.Columns.AddRange(New System.Data.DataColumn() {Me.dtTypeInchY, Me.dcDescInchY, Me.dcWLInchY, Me.dcDepthInchY, Me.dcIInchY, Me.dcZInchY})
+        Me.dtChooseInchYY.Columns.AddRange(New System.Data.DataColumn() {Me.dcTypeInchY, Me.dcDescInchY, Me.dcWLInchY, Me.dcDepthInchY, Me.dcIInchY, Me.dcZInchY})
         Me.dtChooseInchYY.TableName = "dtChooseInchYY"
         '
-        'dtTypeInchY
+        'dcTypeInchY
         '
-        Me.dtTypeInchY.ColumnName = "Type"
+        Me.dcTypeInchY.ColumnName = "Type"
         '
         'dcDescInchY
         '
@@ -2482,7 +2482,7 @@ Partial Public Class frmMain
         Me.HelpProvider1.SetHelpKeyword(Me, "")
         Me.HelpProvider1.SetHelpNavigator(Me, System.Windows.Forms.HelpNavigator.TableOfContents)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.Menu = Me.File
+        Me.Menu = Me.menuMain
         Me.Name = "frmMain"
         Me.HelpProvider1.SetShowHelp(Me, True)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -81,8 +81,8 @@ Partial Public Class frmMain
         If dvFind.RowFilter = vbNullString Then Exit Sub
         With DataGrid1
             If .VisibleRowCount = 0 Then Exit Sub
-            Dim x As DataGridCell = .CurrentCell
-            If x.RowNumber >= 0 Then
+            Dim cell As DataGridCell = .CurrentCell
+            If cell.RowNumber >= 0 Then
                 .Select(.CurrentCell.RowNumber)
             Else
                 .Select(0)

@@ -146,7 +146,7 @@ Partial Public Class frmMain
     Friend WithEvents matAluminumWrought As System.Windows.Forms.MenuItem
     Friend WithEvents laEvaluationCopy As System.Windows.Forms.Label
     Friend WithEvents menuItemRegistration As System.Windows.Forms.MenuItem
-    Friend WithEvents File As System.Windows.Forms.MainMenu
+    Friend WithEvents menuMain As System.Windows.Forms.MainMenu
     Friend WithEvents menuItemMetric As System.Windows.Forms.MenuItem
     Friend WithEvents menuItemShapeFilter As System.Windows.Forms.MenuItem
     Friend WithEvents menuItemInch As System.Windows.Forms.MenuItem
@@ -275,7 +275,7 @@ Partial Public Class frmMain
     Friend WithEvents dcIInchX As System.Data.DataColumn
     Friend WithEvents dcZInchX As System.Data.DataColumn
     Friend WithEvents dtChooseInchYY As System.Data.DataTable
-    Friend WithEvents dtTypeInchY As System.Data.DataColumn
+    Friend WithEvents dcTypeInchY As System.Data.DataColumn
     Friend WithEvents dcDescInchY As System.Data.DataColumn
     Friend WithEvents DataGridTextBoxColumn3 As System.Windows.Forms.DataGridTextBoxColumn
     Friend WithEvents dcWLInchY As System.Data.DataColumn
