@@ -267,8 +267,7 @@ Partial Public Class frmMain
                         Imin = eI
                     End If
                 Case 14
-                    ' The extra division by 1.0 leaves the factor at 1/24.
-                    Imin = 1 / 1.0 / 24.0 * P * l ^ 3 / MOE / ya
+                    Imin = 1 / 24.0 * P * l ^ 3 / MOE / ya
                 Case 15
                     Imin = 1 / 12.0 * P * l ^ 3 / MOE / ya
                 Case 16
@@ -382,7 +381,7 @@ Partial Public Class frmMain
                         ym = eYMax
                     End If
                 Case 14
-                    ym = 1 / 1.0 / 24.0 * P * l ^ 3 / MOE / I
+                    ym = 1 / 24.0 * P * l ^ 3 / MOE / I
                 Case 15
                     ym = 1 / 12.0 * P * l ^ 3 / MOE / I
                 Case 16

@@ -903,7 +903,7 @@ errorhandler:
         ErrTitle = "ERROR!  Configuration File"
         ErrString = "The configuration file " & fi.FullName & " is missing or corrupted." & vbCr & vbLf
         ErrString = ErrString & "Please re-copy the file from a back-up copy, or re-install Handi-Beams."
-        MsgBox(ErrString, 0, ErrTitle)
+        MsgBox(ErrString, vbOKOnly, ErrTitle)
         On Error GoTo 0
         Application.Exit()
     End Sub

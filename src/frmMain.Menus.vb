@@ -162,7 +162,6 @@ Partial Public Class frmMain
 
         'updates material label both on text labels and in strings for calcs
 
-        Dim strMaterial As String
         ' "&" marks the menu mnemonic. It is stripped so the label text matches the names in
         ' setMOE.
         laMaterial.Text = VB.Replace(sender.text, "&", "")
@@ -191,9 +190,8 @@ Partial Public Class frmMain
         ' Clearing every item first keeps a single material checked.
         sender.checked = True
 
-        strMaterial = sender.text
         ' setMOE strips "&" itself, so the raw text is passed.
-        setMOE(strMaterial)
+        setMOE(sender.text)
 
         clearSelectedFind()
 
@@ -306,7 +304,7 @@ Partial Public Class frmMain
 
         ' same as setmoeiconv but doesn't require existing laYoung value in PSI
 
-        Dim PSI, N As Double
+        Dim PSI As Double
         Dim Pa As Double
         material = VB.Replace(material, "&", "")
         Select Case material
@@ -394,7 +392,7 @@ Partial Public Class frmMain
 
         material = VB.Replace(material, "&", "")
         'sets youngs modulus and mpa both
-        Dim PSI, N As Double ' youngs modulus in this uom
+        Dim PSI As Double ' youngs modulus in this uom
         Dim Pa As Double
         ' Names must match exactly once "&" is removed. An unmatched name leaves PSI and Pa at 0,
         ' so MOE becomes 0.
@@ -596,7 +594,6 @@ Partial Public Class frmMain
         Dim AssmPath As String = Assm.Location
         Dim strFldr, strFile As String
 
-        strFldr = AssmPath
         ' The help file is looked up next to the executable, not in the current directory.
         strFldr = Path.GetDirectoryName(AssmPath)
         strFldr = strFldr & "\"
@@ -622,13 +619,12 @@ Partial Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strArr(18) As String
-        Dim strEx(18) As String
         Dim intWidth As Integer
 
         ' Runs before any data or configuration is loaded.
         checkAccepted()
 
-        PI = 3.141592653589793
+        PI = Math.PI
         I = 0
         Z = 0
 
@@ -714,18 +710,16 @@ Partial Public Class frmMain
         Dim CurrentData As String
         Dim intField As Integer
         Dim tmpStr As String
-        Dim FileToOpen As String
         Dim Pos As Integer
         Dim ErrMsg, ErrTitle As String
         Dim Assm As [Assembly] = [Assembly].GetExecutingAssembly()
         Dim AssmPath As String = Assm.Location
 
-        Dim tmpString As String
+        Dim strFldr As String
         Dim intRowCounter As Integer
 
-        tmpString = AssmPath
-        tmpString = Path.GetDirectoryName(AssmPath)
-        Dim CurFileInfo As New FileInfo(tmpString & "\Database_v3.txt")
+        strFldr = Path.GetDirectoryName(AssmPath)
+        Dim CurFileInfo As New FileInfo(strFldr & "\Database_v3.txt")
 
         intRowCounter = 0
         On Error GoTo errorHandler
